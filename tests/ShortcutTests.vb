@@ -11,7 +11,9 @@ Public Class ShortcutTests
             Assert.Contains("TargetPath=" & Application.ExecutablePath, lines)
             Assert.Contains("WorkingDirectory=" & Application.StartupPath, lines)
         Next
-        Assert.True(IO.File.Exists(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, "log.log")))
+        Dim marker = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData, "log.log")
+        ' The start has let go of the marker, so it opens for writing.
+        IO.File.Open(marker, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Close()
         IO.File.Delete(desktop)
         Start()
         Assert.False(IO.File.Exists(desktop))
