@@ -204,11 +204,11 @@ Public Class frmmain
 
     Sub SetIcon()
 
-        Dim cfgExist As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\log.log"
-        Dim logFileExist As New IO.FileInfo(cfgExist)
+        Dim logPath As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\log.log"
+        Dim logFile As New IO.FileInfo(logPath)
         ' log.log marks that the shortcuts were already made. If it is deleted, both shortcuts are
         ' created again on the next start.
-        If logFileExist.Exists Then
+        If logFile.Exists Then
 
             Exit Sub
 
