@@ -243,7 +243,7 @@ Public Class frmmain
 
         ' The marker is written only after both shortcuts are saved. If either save throws, the
         ' next start tries again.
-        File.Create(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\log.log").Close()
+        File.Create(logPath).Close()
 
     End Sub
 
