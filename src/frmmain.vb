@@ -68,29 +68,29 @@ Public Class frmmain
 
     Private Sub BtnCopy1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCopy1.Click
         '复制单号至剪切板
-        My.Computer.Clipboard.SetData(DataFormats.Text.ToString, TxtSel1.Text)
+        My.Computer.Clipboard.SetData(DataFormats.Text, TxtSel1.Text)
         Lab1.Text = "已复制单号至剪切板..."
         CompressMemory()
     End Sub
 
     Private Sub BtnCopy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCopy2.Click
         '复制单号至剪切板
-        My.Computer.Clipboard.SetData(DataFormats.Text.ToString, TxtSel2.Text)
+        My.Computer.Clipboard.SetData(DataFormats.Text, TxtSel2.Text)
         Lab2.Text = "已复制单号至剪切板..."
     End Sub
     Private Sub BtnCopy3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCopy3.Click
         '复制单号至剪切板
-        My.Computer.Clipboard.SetData(DataFormats.Text.ToString, TxtSel3.Text)
+        My.Computer.Clipboard.SetData(DataFormats.Text, TxtSel3.Text)
         Lab3.Text = "已复制单号至剪切板..."
     End Sub
     Private Sub BtnCopy4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCopy4.Click
         '复制单号至剪切板
-        My.Computer.Clipboard.SetData(DataFormats.Text.ToString, TxtSel4.Text)
+        My.Computer.Clipboard.SetData(DataFormats.Text, TxtSel4.Text)
         Lab4.Text = "已复制单号至剪切板..."
     End Sub
     Private Sub BtnCopy5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCopy5.Click
         '复制单号至剪切板
-        My.Computer.Clipboard.SetData(DataFormats.Text.ToString, TxtSel5.Text)
+        My.Computer.Clipboard.SetData(DataFormats.Text, TxtSel5.Text)
         Lab5.Text = "已复制单号至剪切板..."
     End Sub
 
